@@ -1,0 +1,229 @@
+Imports System.Text
+Imports System.IO.Directory
+Imports System.IO.Path
+Imports Microsoft.Win32
+Imports System.Security.Cryptography
+Imports System.Threading
+
+Public Class Main
+    Function AES_Decrypt(ByVal input As String, ByVal pass As String) As String
+        Dim AES As New RijndaelManaged
+        Dim Hash_AES As New MD5CryptoServiceProvider
+        Dim decrypted As String = ""
+        Try
+            Dim hash(31) As Byte
+            Dim temp As Byte() = Hash_AES.ComputeHash(ASCIIEncoding.ASCII.GetBytes(pass))
+            Array.Copy(temp, 0, hash, 0, 16)
+            Array.Copy(temp, 0, hash, 15, 16)
+            AES.Key = hash
+            AES.Mode = CipherMode.ECB
+            Dim DESDecrypter As ICryptoTransform = AES.CreateDecryptor
+            Dim Buffer As Byte() = Convert.FromBase64String(input)
+            decrypted = ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            Return decrypted
+        Catch ex As Exception
+
+        End Try
+    End Function
+    'Verschlüsselung------------------------------------------------------------------------------------------
+    Function AES_Encrypt(ByVal input As String, ByVal pass As String) As String
+        Dim AES As New RijndaelManaged
+        Dim Hash_AES As New MD5CryptoServiceProvider
+        Dim encrypted As String = ""
+        Try
+            Dim hash(31) As Byte
+            Dim temp As Byte() = Hash_AES.ComputeHash(ASCIIEncoding.ASCII.GetBytes(pass))
+            Array.Copy(temp, 0, hash, 0, 16)
+            Array.Copy(temp, 0, hash, 15, 16)
+            AES.Key = hash
+            AES.Mode = CipherMode.ECB
+            Dim DESEncrypter As ICryptoTransform = AES.CreateEncryptor
+            Dim Buffer As Byte() = ASCIIEncoding.ASCII.GetBytes(input)
+            encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            Return encrypted
+        Catch ex As Exception
+
+        End Try
+    End Function
+    Private Sub settings_btn_Click(sender As System.Object, e As System.EventArgs) Handles settings_btn.Click
+        Form10.Show()
+    End Sub
+
+    Private Sub PasswordManager_btn_Click(sender As System.Object, e As System.EventArgs) Handles PasswordManager_btn.Click
+        Form20.Show()
+    End Sub
+
+    Private Sub check_btn_Click(sender As System.Object, e As System.EventArgs) Handles check_btn.Click
+
+        PasswordCheck.Show()
+
+
+    End Sub
+
+    Private Sub Encryption_btn_Click(sender As System.Object, e As System.EventArgs) Handles Encryption_btn.Click
+        VerEntschlüsselung.Show()
+
+    End Sub
+
+    Private Sub Passwordgen_btn_Click(sender As System.Object, e As System.EventArgs) Handles Passwordgen_btn.Click
+        Form9.Show()
+
+    End Sub
+
+    Private Sub plusown_btn_Click(sender As System.Object, e As System.EventArgs) Handles plusown_btn.Click
+        Form12.Show()
+
+    End Sub
+
+    Private Sub pin_btn_Click(sender As System.Object, e As System.EventArgs) Handles pin_btn.Click
+        Form13.Show()
+
+    End Sub
+
+    Private Sub ClearClipboardToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ClearClipboardToolStripMenuItem.Click
+
+        Clipboard.Clear()
+
+    End Sub
+
+    Private Sub FirstSetup_btn_Click(sender As System.Object, e As System.EventArgs) Handles FirstSetup_btn.Click
+        FirstSetUp.Show()
+        FirstSetup_btn.Visible = False
+    End Sub
+
+    Private Sub Main_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en")
+
+
+        Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo("en")
+        If My.Settings.Sprache = "DE" Then
+            Try
+                Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("de")
+                Thread.CurrentThread.CurrentUICulture = New System.Globalization.CultureInfo("de")
+                FirstSetup_btn.Text = "Master Passwort festlegen"
+                CloseToolStripMenuItem.Text = "Beenden"
+
+                UsernameToolStripMenuItem.Text = "Benutzernamen Tools"
+                OnlineToolStripMenuItem.Text = "Online Passwort Generator"
+                AboutToolStripMenuItem.Text = "Über"
+                FileToolStripMenuItem.Text = "Datei"
+                MoreToolStripMenuItem.Text = "Mehr"
+                ClearClipboardToolStripMenuItem.Text = "Zwischenablage leeren"
+            Catch ex As Exception
+
+            End Try
+
+        End If
+
+        If My.Settings.firstsetup = "Yes" Then
+            FirstSetup_btn.Visible = True
+        Else
+            FirstSetup_btn.Visible = False
+        End If
+        If My.Settings.MasterPasswort = "" Then
+            FirstSetup_btn.Visible = True
+        Else
+            FirstSetup_btn.Visible = False
+        End If
+
+        Try
+
+
+            QucikPswComboBox.SelectedIndex = 4
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+        Close()
+
+    End Sub
+
+    Private Sub UsernameToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UsernameToolStripMenuItem.Click
+        Form19.Show()
+    End Sub
+
+    Private Sub PasswordTextBox_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles PasswordTextBox.KeyDown
+        Dim HashedPassword = AES_Encrypt(PasswordTextBox.Text, "Encryption12")
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True 'wenn man enter drückt, sind wir immer noch im textbox, sonst würde eine neue Zeile erstellt werden
+            If HashedPassword = My.Settings.MasterPasswort Then
+                Form18.Show()
+                PasswordTextBox.Clear() 'Überprüfe ob das eigegebene Password übereinstimmt wenn ja---> Gehe weter zum Password Manager diverse Passwörter hinzufügen''''''''''''''
+            Else
+                If My.Settings.Sprache = "EN" Then
+                    MsgBox("Wrong Password", MsgBoxStyle.Critical)
+                    PasswordTextBox.Clear()
+                End If
+                If My.Settings.Sprache = "DE" Then
+                    MsgBox("Falsches Passwort", MsgBoxStyle.Critical)
+                    PasswordTextBox.Clear()
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub PasswordTextBox_TextChanged(sender As System.Object, e As System.EventArgs) Handles PasswordTextBox.TextChanged
+
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        Form15.Show()
+    End Sub
+
+    Private Sub UpdatesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpdatesToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://vendor.example/Passwortgenerator.html")
+    End Sub
+
+    Private Sub TortavoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TortavoToolStripMenuItem.Click
+        System.Diagnostics.Process.Start("http://vendor.example")
+    End Sub
+
+    Private Sub MoreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MoreToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub InfoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub QucikPswComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles QucikPswComboBox.SelectedIndexChanged
+
+    End Sub
+
+    Private Sub QucikPassword_btn_Click(sender As System.Object, e As System.EventArgs) Handles QucikPassword_btn.Click
+        If QucikPswComboBox.SelectedIndex = 0 Then
+            Form5.Show()
+        End If
+        If QucikPswComboBox.SelectedIndex = 1 Then
+            Form3.Show()
+        End If
+        If QucikPswComboBox.SelectedIndex = 2 Then
+            Form1.Show()
+        End If
+        If QucikPswComboBox.SelectedIndex = 3 Then
+            Form4.Show()
+        End If
+
+        If QucikPswComboBox.SelectedIndex = 4 Then
+            Form6.Show()
+        End If
+        If QucikPswComboBox.SelectedIndex = 5 Then
+            Form7.Show()
+        End If
+        If QucikPswComboBox.SelectedIndex = 6 Then
+            Form8.Show()
+        End If
+    End Sub
+
+    Private Sub OnlineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OnlineToolStripMenuItem.Click
+        If My.Settings.Sprache = "DE" Then
+            System.Diagnostics.Process.Start("http://vendor.example/Online/PasswordGeneratorOnline/index.html")
+        Else
+            System.Diagnostics.Process.Start("http://vendor.example/Online/PasswordGeneratorOnline/indexEn.html")
+        End If
+
+    End Sub
+End Class
