@@ -1,10 +1,14 @@
 Public Class Form12
+    Friend Const Upper As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+    Friend Const Lower As String = "abcdefghijklmnopqrstuvwxyz"
+    Friend Const Digits As String = "1234567890"
+    Friend Const Special As String = "!§$%&/()=?'#*+°^<>-_/*-+"
 
     ''' <summary>
     ''' Returns an even-chance position from 1 to max for Mid, which counts from 1; max of zero or
     ''' less gives 1.
     ''' </summary>
-    Private Shared Function SecureIndex(ByVal max As Integer) As Integer
+    Friend Shared Function SecureIndex(ByVal max As Integer) As Integer
         If max <= 0 Then Return 1
         Dim buffer(3) As Byte
         Dim value As UInteger
@@ -27,7 +31,7 @@ Public Class Form12
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
 
-        ZK = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        ZK = Upper
         Zeichen = 1
 
         erlaubte += ZK
@@ -52,7 +56,7 @@ Public Class Form12
         Dim erlaubte As String = ""
         Dim K As Integer
 
-        KK = "abcdefghijklmnopqrstuvwxyz"
+        KK = Lower
         Zeichen = 1
 
         erlaubte += KK
@@ -76,7 +80,7 @@ Public Class Form12
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
 
-        ZZ = "1234567890"
+        ZZ = Digits
         Ziffern = 1
 
         erlaubte += ZZ
@@ -101,7 +105,7 @@ Public Class Form12
         Dim erlaubte As String = ""
 
         ' Len is 24 here; /, *, - and + appear twice and so come up twice as often.
-        SZ = "!§$%&/()=?'#*+°^<>-_/*-+"
+        SZ = Special
         Zeichen = 1
 
         erlaubte += SZ
