@@ -175,7 +175,7 @@ Public Class Form2
         TextBox2.Text = InputBox("Passwort eingeben - Please enter password", "Enter Password")
 
         If TextBox2.Text = My.Settings.MasterPasswort Then
-            Form14.Show()
+            Form18.Show()
         Else
             MsgBox("Falsche Eingabe - False input")
         End If
@@ -191,7 +191,7 @@ Public Class Form2
         Try
 
             If FinalPass = My.Settings.MasterPasswort Then
-                Form14.Show()
+                Form18.Show()
             Else
                 MsgBox("Wrong Password", MsgBoxStyle.Critical)
             End If
@@ -512,7 +512,7 @@ Public Class Form2
         End If
     End Sub
     Private Sub Button11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        AES_Verschluesselung.Show()
+        VerEntschlüsselung.Show()
     End Sub
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         PasswordSidebar.Show()

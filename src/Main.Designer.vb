@@ -31,6 +31,7 @@ Partial Class Main
         Me.MoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UsernameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OnlineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasswordGeneratorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TortavoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -93,7 +94,7 @@ Partial Class Main
         '
         'MoreToolStripMenuItem
         '
-        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UsernameToolStripMenuItem, Me.OnlineToolStripMenuItem})
+        Me.MoreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UsernameToolStripMenuItem, Me.OnlineToolStripMenuItem, Me.PasswordGeneratorToolStripMenuItem})
         resources.ApplyResources(Me.MoreToolStripMenuItem, "MoreToolStripMenuItem")
         Me.MoreToolStripMenuItem.ForeColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(225, Byte), Integer))
         Me.MoreToolStripMenuItem.Name = "MoreToolStripMenuItem"
@@ -109,6 +110,12 @@ Partial Class Main
         Me.OnlineToolStripMenuItem.Image = My.Resources.Resources.blueOnline
         Me.OnlineToolStripMenuItem.Name = "OnlineToolStripMenuItem"
         resources.ApplyResources(Me.OnlineToolStripMenuItem, "OnlineToolStripMenuItem")
+        '
+        'PasswordGeneratorToolStripMenuItem
+        '
+        Me.PasswordGeneratorToolStripMenuItem.Image = My.Resources.Resources.passwordgen
+        Me.PasswordGeneratorToolStripMenuItem.Name = "PasswordGeneratorToolStripMenuItem"
+        resources.ApplyResources(Me.PasswordGeneratorToolStripMenuItem, "PasswordGeneratorToolStripMenuItem")
         '
         'InfoToolStripMenuItem
         '
@@ -279,4 +286,5 @@ Partial Class Main
     Friend WithEvents UsernameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OnlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordGeneratorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -133,6 +133,8 @@ Public Class Main
         Catch ex As Exception
 
         End Try
+        StartUpdateCheck.Show()
+        StartUpdateCheck.Close()
 
     End Sub
 
@@ -179,6 +181,10 @@ Public Class Main
 
     Private Sub TortavoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TortavoToolStripMenuItem.Click
         System.Diagnostics.Process.Start("http://vendor.example")
+    End Sub
+
+    Private Sub PasswordGeneratorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PasswordGeneratorToolStripMenuItem.Click
+        Form2.Show()
     End Sub
 
     Private Sub MoreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MoreToolStripMenuItem.Click
