@@ -13,7 +13,7 @@ Public Class SelectDataBase
             For Each filename In My.Computer.FileSystem.GetFiles(path)
                 ' Strips the folder prefix so only the file name is listed, e.g.
                 ' ...\SavedFiles\work.txt becomes work.txt.
-                filename = filename.Replace(path, Nothing)
+                filename = System.IO.Path.GetFileName(filename)
                 Form18.ComboBox2.Items.Add(filename)
             Next
         Catch ex As Exception
@@ -28,7 +28,7 @@ Public Class SelectDataBase
         Dim filename As String
         Try
             For Each filename In My.Computer.FileSystem.GetFiles(path)
-                filename = filename.Replace(path, Nothing)
+                filename = System.IO.Path.GetFileName(filename)
                 ListBox1.Items.Add(filename)
             Next
         Catch ex As Exception
@@ -61,7 +61,7 @@ Public Class SelectDataBase
         Try
             ListBox1.Items.Clear()
             For Each filename In My.Computer.FileSystem.GetFiles(path)
-                filename = filename.Replace(path, Nothing)
+                filename = System.IO.Path.GetFileName(filename)
                 ListBox1.Items.Add(filename)
             Next
 
