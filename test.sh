@@ -7,7 +7,7 @@ dpkg -s mono-complete xvfb >/dev/null 2>&1 || { apt-get update -qq && DEBIAN_FRO
 dotnet build tests/PasswordManager.Tests -nologo -v q || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 export MONO_IOMAP=all
-xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+timeout 900 xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
   tests/PasswordManager.Tests/bin/Debug/net48/PasswordManager.Tests.dll -noappdomain | tee /tmp/xunit-summary.txt
 status=${PIPESTATUS[0]}
 summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' /tmp/xunit-summary.txt | tail -n 1)
