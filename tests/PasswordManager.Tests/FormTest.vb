@@ -23,11 +23,7 @@ Public MustInherit Class FormTest
     Protected Sub New()
         Environment.SetEnvironmentVariable("USERPROFILE", Profile)
         UpdateSiteNames(Application.ProductVersion)
-        Settings.Sprache = "EN"
-        Settings.MasterPasswort = ""
-        Settings.firstsetup = "Yes"
-        Settings.clipboard = "Yes"
-        Settings.Save()
+        Settings.Reset()
     End Sub
 
     Protected Shared Sub UpdateSiteNames(ByVal version As String)

@@ -25,6 +25,7 @@ Public Class ManagerTests
         Assert.False(IsOpen(Of FirstSetUp)())
         Settings.Reload()
         Assert.NotEqual("", Settings.MasterPasswort)
+        Assert.Equal("EN", Settings.Sprache)
 
         Forms.Main.PasswordTextBox.Text = "geheim"
         PressEnter(Forms.Main.PasswordTextBox)
