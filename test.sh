@@ -3,7 +3,7 @@
 # On a fresh machine it first installs Debian's mono-complete and xvfb.
 set -u
 cd "$(dirname "$0")"
-dpkg -s mono-complete xvfb >/dev/null 2>&1 || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb >/dev/null; } || exit 1
+dpkg -s mono-complete xvfb xauth >/dev/null 2>&1 || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth >/dev/null; } || exit 1
 dotnet build tests/PasswordManager.Tests -nologo -v q || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 export MONO_IOMAP=all
