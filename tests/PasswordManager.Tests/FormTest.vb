@@ -88,5 +88,6 @@ Public MustInherit Class FormTest
             f.Close()
         Next
         Environment.SetEnvironmentVariable("USERPROFILE", Nothing)
+        IO.Directory.Delete(Profile, True)
     End Sub
 End Class
