@@ -14,6 +14,8 @@ Public Class StartUpdateCheck
             Dim Line As String
 
             Line = reader.ReadToEnd()
+            reader.Close()
+            httpResponse.Close()
             ProgrammVersion = Application.ProductVersion()
             If Line.Contains(ProgrammVersion) Then
 

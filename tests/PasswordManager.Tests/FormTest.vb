@@ -14,7 +14,6 @@ Public MustInherit Class FormTest
     Shared Sub New()
         Dim listener As New TcpListener(IPAddress.Loopback, 0)
         listener.Start()
-        ServicePointManager.DefaultConnectionLimit = 1000 ' StartUpdateCheck leaves its responses open
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", CType(listener.LocalEndpoint, IPEndPoint).Port)
         Dim server As New Threading.Thread(Sub() UpdateServer.UpdateServer.Serve(listener, UpdateFile)) With {.IsBackground = True}
         server.Start()
