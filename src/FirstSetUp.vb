@@ -5,7 +5,7 @@ Public Class FirstSetUp
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" And TextBox1.Text = TextBox2.Text Then
-            My.Settings.MasterPasswort = Main.AES_Encrypt(TextBox1.Text, "Encryption12")
+            My.Settings.MasterPasswort = Main.MasterPasswortHash(TextBox1.Text)
             My.Settings.firstsetup = "No"
             My.Settings.Save()
             Close()

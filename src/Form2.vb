@@ -7,13 +7,13 @@ Public Class Form2
         Dim encrypted As String = ""
         Try
             Dim tDESkey(31) As Byte
-            Dim hashBytes As Byte() = hash.ComputeHash(System.Text.ASCIIEncoding.ASCII.GetBytes(pass))
+            Dim hashBytes As Byte() = hash.ComputeHash(System.Text.Encoding.UTF8.GetBytes(pass))
             Array.Copy(hashBytes, 0, tDESkey, 0, 16)
             Array.Copy(hashBytes, 0, tDESkey, 15, 16)
             AES.Key = tDESkey
             AES.Mode = CipherMode.ECB
             Dim DESEncrypter As ICryptoTransform = AES.CreateEncryptor
-            Dim Buffer As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(input)
+            Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(input)
             encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return encrypted
         Catch ex As Exception
@@ -185,7 +185,7 @@ Public Class Form2
     Private Sub MeinePasswörterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MeinePasswörterToolStripMenuItem.Click
 
 
-        Dim FinalPass As String = AES_Encrypt(InputBox("Bitte MasterPasswort eingeben - Please enter MasterPassword"), "Encryption12")
+        Dim FinalPass As String = Main.MasterPasswortHash(InputBox("Bitte MasterPasswort eingeben - Please enter MasterPassword"))
 
 
         Try

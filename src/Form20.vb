@@ -4,7 +4,7 @@ Public Class Form20
     ''' Checks the master password as Main.PasswordTextBox_KeyDown does; Enter clicks Login.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If Main.AES_Encrypt(TextBox1.Text, "Encryption12") = My.Settings.MasterPasswort Then
+        If Main.MasterPasswortHash(TextBox1.Text) = My.Settings.MasterPasswort Then
             Form18.Show()
             Close()
         Else

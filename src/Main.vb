@@ -12,14 +12,14 @@ Public Class Main
         Dim decrypted As String = ""
         Try
             Dim hash(31) As Byte
-            Dim temp As Byte() = Hash_AES.ComputeHash(ASCIIEncoding.ASCII.GetBytes(pass))
+            Dim temp As Byte() = Hash_AES.ComputeHash(Encoding.UTF8.GetBytes(pass))
             Array.Copy(temp, 0, hash, 0, 16)
             Array.Copy(temp, 0, hash, 15, 16)
             AES.Key = hash
             AES.Mode = CipherMode.ECB
             Dim DESDecrypter As ICryptoTransform = AES.CreateDecryptor
             Dim Buffer As Byte() = Convert.FromBase64String(input)
-            decrypted = ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+            decrypted = Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return decrypted
         Catch ex As Exception
 
@@ -32,18 +32,33 @@ Public Class Main
         Dim encrypted As String = ""
         Try
             Dim hash(31) As Byte
-            Dim temp As Byte() = Hash_AES.ComputeHash(ASCIIEncoding.ASCII.GetBytes(pass))
+            Dim temp As Byte() = Hash_AES.ComputeHash(Encoding.UTF8.GetBytes(pass))
             Array.Copy(temp, 0, hash, 0, 16)
             Array.Copy(temp, 0, hash, 15, 16)
             AES.Key = hash
             AES.Mode = CipherMode.ECB
             Dim DESEncrypter As ICryptoTransform = AES.CreateEncryptor
-            Dim Buffer As Byte() = ASCIIEncoding.ASCII.GetBytes(input)
+            Dim Buffer As Byte() = Encoding.UTF8.GetBytes(input)
             encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
             Return encrypted
         Catch ex As Exception
 
         End Try
+    End Function
+    ''' <summary>
+    ''' The master password as it is stored: salt and PBKDF2 hash, with the salt of the stored value,
+    ''' or a new salt when none is stored. A value stored before as AES_Encrypt(…, "Encryption12"), with
+    ''' "?" for each non-ASCII character, is stored anew as a hash when the password matches it.
+    ''' </summary>
+    Function MasterPasswortHash(ByVal input As String) As String
+        Dim Teile() As String = My.Settings.MasterPasswort.Split(":"c)
+        Using PBKDF2 As Rfc2898DeriveBytes = If(Teile.Length = 2, New Rfc2898DeriveBytes(input, Convert.FromBase64String(Teile(0)), 10000, HashAlgorithmName.SHA256), New Rfc2898DeriveBytes(input, 16, 10000, HashAlgorithmName.SHA256))
+            MasterPasswortHash = Convert.ToBase64String(PBKDF2.Salt) + ":" + Convert.ToBase64String(PBKDF2.GetBytes(32))
+        End Using
+        If Teile.Length = 1 AndAlso My.Settings.MasterPasswort = AES_Encrypt(Encoding.ASCII.GetString(Encoding.ASCII.GetBytes(input)), "Encryption12") Then
+            My.Settings.MasterPasswort = MasterPasswortHash
+            My.Settings.Save()
+        End If
     End Function
     Private Sub settings_btn_Click(sender As System.Object, e As System.EventArgs) Handles settings_btn.Click
         Form10.Show()
@@ -148,7 +163,7 @@ Public Class Main
     End Sub
 
     Private Sub PasswordTextBox_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles PasswordTextBox.KeyDown
-        Dim HashedPassword = AES_Encrypt(PasswordTextBox.Text, "Encryption12")
+        Dim HashedPassword = MasterPasswortHash(PasswordTextBox.Text)
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True 'wenn man enter drückt, sind wir immer noch im textbox, sonst würde eine neue Zeile erstellt werden
             If HashedPassword = My.Settings.MasterPasswort Then

@@ -5,6 +5,7 @@
 Public Class ManagerTests
     Inherits FormTest
 
+    ''' <summary>Stores the master password as it was stored before the hash: AES_Encrypt(…, "Encryption12").</summary>
     Private Shared Sub SetMasterPassword(ByVal password As String)
         Settings.MasterPasswort = Forms.Main.AES_Encrypt(password, "Encryption12")
     End Sub
@@ -14,20 +15,24 @@ Public Class ManagerTests
         Forms.Main.Show()
         Forms.Main.FirstSetup_btn.PerformClick()
         Dim setUp As FirstSetUp = Forms.FirstSetUp
-        setUp.TextBox1.Text = "geheim"
+        setUp.TextBox1.Text = "Müller"
         setUp.TextBox2.Text = "anders"
         Assert.NotNull(MessageFrom(Sub() setUp.Button1.PerformClick()))
         Assert.Equal("", Settings.MasterPasswort)
 
-        setUp.TextBox2.Text = "geheim"
+        setUp.TextBox2.Text = "Müller"
         setUp.Button1.PerformClick()
         Assert.Equal("No", Settings.firstsetup)
         Assert.False(IsOpen(Of FirstSetUp)())
         Settings.Reload()
         Assert.NotEqual("", Settings.MasterPasswort)
+        Assert.Null(Forms.Main.AES_Decrypt(Settings.MasterPasswort, "Encryption12"))
         Assert.Equal("EN", Settings.Sprache)
 
-        Forms.Main.PasswordTextBox.Text = "geheim"
+        Forms.Main.PasswordTextBox.Text = "Mäller"
+        Assert.Equal("Wrong Password", MessageFrom(Sub() PressEnter(Forms.Main.PasswordTextBox)))
+        Assert.False(IsOpen(Of Form18)())
+        Forms.Main.PasswordTextBox.Text = "Müller"
         PressEnter(Forms.Main.PasswordTextBox)
         Assert.True(IsOpen(Of Form18)())
     End Sub
@@ -46,6 +51,7 @@ Public Class ManagerTests
         login.Button1.PerformClick()
         Assert.True(IsOpen(Of Form18)())
         Assert.False(IsOpen(Of Form20)())
+        Assert.Null(Forms.Main.AES_Decrypt(Settings.MasterPasswort, "Encryption12"))
     End Sub
 
     <Fact>

@@ -29,18 +29,18 @@ Public Class ToolTests
         Forms.Main.Show()
         Forms.Main.Encryption_btn.PerformClick()
         Dim crypt As VerEntschlüsselung = Forms.VerEntschlüsselung
-        crypt.TextBox1.Text = "Hallo Welt"
+        crypt.TextBox1.Text = "Grüße, Welt"
         crypt.TextBox2.Text = "Schlüssel"
         crypt.Button1.PerformClick()
-        Assert.NotEqual("Hallo Welt", crypt.TextBox3.Text)
+        Assert.NotEqual("Grüße, Welt", crypt.TextBox3.Text)
 
         crypt.TextBox1.Text = crypt.TextBox3.Text
         crypt.Button2.PerformClick()
-        Assert.Equal("Hallo Welt", crypt.TextBox3.Text)
+        Assert.Equal("Grüße, Welt", crypt.TextBox3.Text)
 
         crypt.TextBox1.Text = "kein Geheimtext"
         Assert.Equal("Decryption failed: wrong key or text", MessageFrom(Sub() crypt.Button2.PerformClick()))
-        Assert.Equal("Hallo Welt", crypt.TextBox3.Text)
+        Assert.Equal("Grüße, Welt", crypt.TextBox3.Text)
     End Sub
 
     <Fact>
