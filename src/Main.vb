@@ -163,8 +163,8 @@ Public Class Main
     End Sub
 
     Private Sub PasswordTextBox_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles PasswordTextBox.KeyDown
-        Dim HashedPassword = MasterPasswortHash(PasswordTextBox.Text)
         If e.KeyCode = Keys.Enter Then
+            Dim HashedPassword = MasterPasswortHash(PasswordTextBox.Text)
             e.SuppressKeyPress = True 'wenn man enter drückt, sind wir immer noch im textbox, sonst würde eine neue Zeile erstellt werden
             If HashedPassword = My.Settings.MasterPasswort Then
                 Form18.Show()
