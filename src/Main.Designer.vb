@@ -23,7 +23,7 @@ Partial Class Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Main))
-        Me.QucikPswComboBox = New System.Windows.Forms.ComboBox()
+        Me.QuickPswComboBox = New System.Windows.Forms.ComboBox()
         Me.PasswordTextBox = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -38,7 +38,7 @@ Partial Class Main
         Me.UpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearClipboardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FirstSetup_btn = New System.Windows.Forms.Button()
-        Me.QucikPassword_btn = New System.Windows.Forms.Button()
+        Me.QuickPassword_btn = New System.Windows.Forms.Button()
         Me.settings_btn = New System.Windows.Forms.Button()
         Me.Encryption_btn = New System.Windows.Forms.Button()
         Me.pin_btn = New System.Windows.Forms.Button()
@@ -49,15 +49,15 @@ Partial Class Main
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'QucikPswComboBox
+        'QuickPswComboBox
         '
-        Me.QucikPswComboBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(52, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.QucikPswComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        resources.ApplyResources(Me.QucikPswComboBox, "QucikPswComboBox")
-        Me.QucikPswComboBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(225, Byte), Integer))
-        Me.QucikPswComboBox.FormattingEnabled = True
-        Me.QucikPswComboBox.Items.AddRange(New Object() {resources.GetString("QucikPswComboBox.Items"), resources.GetString("QucikPswComboBox.Items1"), resources.GetString("QucikPswComboBox.Items2"), resources.GetString("QucikPswComboBox.Items3"), resources.GetString("QucikPswComboBox.Items4"), resources.GetString("QucikPswComboBox.Items5"), resources.GetString("QucikPswComboBox.Items6")})
-        Me.QucikPswComboBox.Name = "QucikPswComboBox"
+        Me.QuickPswComboBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(52, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.QuickPswComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        resources.ApplyResources(Me.QuickPswComboBox, "QuickPswComboBox")
+        Me.QuickPswComboBox.ForeColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.QuickPswComboBox.FormattingEnabled = True
+        Me.QuickPswComboBox.Items.AddRange(New Object() {resources.GetString("QuickPswComboBox.Items"), resources.GetString("QuickPswComboBox.Items1"), resources.GetString("QuickPswComboBox.Items2"), resources.GetString("QuickPswComboBox.Items3"), resources.GetString("QuickPswComboBox.Items4"), resources.GetString("QuickPswComboBox.Items5"), resources.GetString("QuickPswComboBox.Items6")})
+        Me.QuickPswComboBox.Name = "QuickPswComboBox"
         '
         'PasswordTextBox
         '
@@ -157,15 +157,15 @@ Partial Class Main
         Me.FirstSetup_btn.Name = "FirstSetup_btn"
         Me.FirstSetup_btn.UseVisualStyleBackColor = False
         '
-        'QucikPassword_btn
+        'QuickPassword_btn
         '
-        Me.QucikPassword_btn.BackColor = System.Drawing.Color.FromArgb(CType(CType(52, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(94, Byte), Integer))
-        Me.QucikPassword_btn.BackgroundImage = My.Resources.Resources.green30
-        resources.ApplyResources(Me.QucikPassword_btn, "QucikPassword_btn")
-        Me.QucikPassword_btn.FlatAppearance.BorderSize = 0
-        Me.QucikPassword_btn.ForeColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(225, Byte), Integer))
-        Me.QucikPassword_btn.Name = "QucikPassword_btn"
-        Me.QucikPassword_btn.UseVisualStyleBackColor = False
+        Me.QuickPassword_btn.BackColor = System.Drawing.Color.FromArgb(CType(CType(52, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(94, Byte), Integer))
+        Me.QuickPassword_btn.BackgroundImage = My.Resources.Resources.green30
+        resources.ApplyResources(Me.QuickPassword_btn, "QuickPassword_btn")
+        Me.QuickPassword_btn.FlatAppearance.BorderSize = 0
+        Me.QuickPassword_btn.ForeColor = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(225, Byte), Integer))
+        Me.QuickPassword_btn.Name = "QuickPassword_btn"
+        Me.QuickPassword_btn.UseVisualStyleBackColor = False
         '
         'settings_btn
         '
@@ -243,8 +243,8 @@ Partial Class Main
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(44, Byte), Integer), CType(CType(62, Byte), Integer), CType(CType(80, Byte), Integer))
         Me.Controls.Add(Me.FirstSetup_btn)
-        Me.Controls.Add(Me.QucikPswComboBox)
-        Me.Controls.Add(Me.QucikPassword_btn)
+        Me.Controls.Add(Me.QuickPswComboBox)
+        Me.Controls.Add(Me.QuickPassword_btn)
         Me.Controls.Add(Me.settings_btn)
         Me.Controls.Add(Me.PasswordTextBox)
         Me.Controls.Add(Me.Encryption_btn)
@@ -264,8 +264,8 @@ Partial Class Main
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents QucikPswComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents QucikPassword_btn As System.Windows.Forms.Button
+    Friend WithEvents QuickPswComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents QuickPassword_btn As System.Windows.Forms.Button
     Friend WithEvents settings_btn As System.Windows.Forms.Button
     Friend WithEvents PasswordTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Encryption_btn As System.Windows.Forms.Button

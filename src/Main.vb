@@ -144,7 +144,7 @@ Public Class Main
         Try
 
 
-            QucikPswComboBox.SelectedIndex = 4
+            QuickPswComboBox.SelectedIndex = 4
         Catch ex As Exception
 
         End Try
@@ -210,31 +210,31 @@ Public Class Main
 
     End Sub
 
-    Private Sub QucikPswComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles QucikPswComboBox.SelectedIndexChanged
+    Private Sub QuickPswComboBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles QuickPswComboBox.SelectedIndexChanged
 
     End Sub
 
-    Private Sub QucikPassword_btn_Click(sender As System.Object, e As System.EventArgs) Handles QucikPassword_btn.Click
-        If QucikPswComboBox.SelectedIndex = 0 Then
+    Private Sub QuickPassword_btn_Click(sender As System.Object, e As System.EventArgs) Handles QuickPassword_btn.Click
+        If QuickPswComboBox.SelectedIndex = 0 Then
             Form5.Show()
         End If
-        If QucikPswComboBox.SelectedIndex = 1 Then
+        If QuickPswComboBox.SelectedIndex = 1 Then
             Form3.Show()
         End If
-        If QucikPswComboBox.SelectedIndex = 2 Then
+        If QuickPswComboBox.SelectedIndex = 2 Then
             Form1.Show()
         End If
-        If QucikPswComboBox.SelectedIndex = 3 Then
+        If QuickPswComboBox.SelectedIndex = 3 Then
             Form4.Show()
         End If
 
-        If QucikPswComboBox.SelectedIndex = 4 Then
+        If QuickPswComboBox.SelectedIndex = 4 Then
             Form6.Show()
         End If
-        If QucikPswComboBox.SelectedIndex = 5 Then
+        If QuickPswComboBox.SelectedIndex = 5 Then
             Form7.Show()
         End If
-        If QucikPswComboBox.SelectedIndex = 6 Then
+        If QuickPswComboBox.SelectedIndex = 6 Then
             Form8.Show()
         End If
     End Sub

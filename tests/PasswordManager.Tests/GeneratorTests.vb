@@ -6,8 +6,8 @@ Public Class GeneratorTests
 
     Private Shared Function QuickPassword(ByVal index As Integer) As QuickPassword
         Forms.Main.Show()
-        Forms.Main.QucikPswComboBox.SelectedIndex = index
-        Forms.Main.QucikPassword_btn.PerformClick()
+        Forms.Main.QuickPswComboBox.SelectedIndex = index
+        Forms.Main.QuickPassword_btn.PerformClick()
         Return Application.OpenForms.OfType(Of QuickPassword)().Single()
     End Function
 

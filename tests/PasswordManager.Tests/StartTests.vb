@@ -20,8 +20,8 @@ Public Class StartTests
         main.Show()
 
         Assert.Same(Forms.Main, main)
-        Assert.Equal(7, main.QucikPswComboBox.Items.Count)
-        Assert.Equal(4, main.QucikPswComboBox.SelectedIndex)
+        Assert.Equal(7, main.QuickPswComboBox.Items.Count)
+        Assert.Equal(4, main.QuickPswComboBox.SelectedIndex)
         Assert.True(main.FirstSetup_btn.Visible)
         Assert.True(IsOpen(Of Updateform)())
         Assert.False(IsOpen(Of StartUpdateCheck)())
