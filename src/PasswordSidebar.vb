@@ -3,7 +3,6 @@ Public Class PasswordSidebar
     Public Function ShowSidebar()
         Me.Visible = True
         Dim screenWidth As Integer = Screen.PrimaryScreen.WorkingArea.Width
-        Dim screenHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height
         ' Centres the bar at the top edge. The division is floating-point and the Integer
         ' conversion rounds to even, so 1366 and a 401 wide bar give 683 - 200.5 = 482.5, placed
         ' at 482.
@@ -12,19 +11,15 @@ Public Class PasswordSidebar
     Public Function HideSidebar()
         Me.Visible = True
         Dim screenWidth As Integer = Screen.PrimaryScreen.WorkingArea.Width
-        Dim screenHeight As Integer = Screen.PrimaryScreen.WorkingArea.Height
         ' Hiding leaves the bar visible and lifts it 43 pixels above the top, leaving only its
         ' lower part to click; a click on the form shows it again.
         Me.Location = New Point((screenWidth / 2) - (Me.Width / 2), -43)
     End Function
-    Private Sub Pattern_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub PasswordSidebar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ShowSidebar()
     End Sub
 
-    ''' <summary>
-    ''' Handles ButtonWebsite despite its name; Button1 goes to Button1_Click_1.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonWebsite.Click
+    Private Sub ButtonWebsite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonWebsite.Click
         ' Selecting all first makes Copy take the whole text.
         Form18.TextBox3.SelectAll()
         Form18.TextBox3.Copy()
@@ -50,7 +45,7 @@ Public Class PasswordSidebar
         Form18.TextBox6.Copy()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Clears everything on the clipboard, not only what this bar copied.
         Clipboard.Clear()
     End Sub
