@@ -4,18 +4,16 @@ Public Class Form2
     Function AES_Encrypt(ByVal input As String, ByVal pass As String) As String
         Dim AES As New RijndaelManaged
         Dim hash As New MD5CryptoServiceProvider
-        Dim encrypted As String = ""
         Try
-            Dim tDESkey(31) As Byte
+            Dim key(31) As Byte
             Dim hashBytes As Byte() = hash.ComputeHash(System.Text.Encoding.UTF8.GetBytes(pass))
-            Array.Copy(hashBytes, 0, tDESkey, 0, 16)
-            Array.Copy(hashBytes, 0, tDESkey, 15, 16)
-            AES.Key = tDESkey
+            Array.Copy(hashBytes, 0, key, 0, 16)
+            Array.Copy(hashBytes, 0, key, 15, 16)
+            AES.Key = key
             AES.Mode = CipherMode.ECB
-            Dim DESEncrypter As ICryptoTransform = AES.CreateEncryptor
+            Dim AESEncrypter As ICryptoTransform = AES.CreateEncryptor
             Dim Buffer As Byte() = System.Text.Encoding.UTF8.GetBytes(input)
-            encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
-            Return encrypted
+            Return Convert.ToBase64String(AESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
 
         End Try

@@ -8,19 +8,17 @@ Imports System.Threading
 Public Class Main
     Function AES_Decrypt(ByVal input As String, ByVal pass As String) As String
         Dim AES As New RijndaelManaged
-        Dim Hash_AES As New MD5CryptoServiceProvider
-        Dim decrypted As String = ""
+        Dim Hash_MD5 As New MD5CryptoServiceProvider
         Try
-            Dim hash(31) As Byte
-            Dim temp As Byte() = Hash_AES.ComputeHash(Encoding.UTF8.GetBytes(pass))
-            Array.Copy(temp, 0, hash, 0, 16)
-            Array.Copy(temp, 0, hash, 15, 16)
-            AES.Key = hash
+            Dim key(31) As Byte
+            Dim hashBytes As Byte() = Hash_MD5.ComputeHash(Encoding.UTF8.GetBytes(pass))
+            Array.Copy(hashBytes, 0, key, 0, 16)
+            Array.Copy(hashBytes, 0, key, 15, 16)
+            AES.Key = key
             AES.Mode = CipherMode.ECB
-            Dim DESDecrypter As ICryptoTransform = AES.CreateDecryptor
+            Dim AESDecrypter As ICryptoTransform = AES.CreateDecryptor
             Dim Buffer As Byte() = Convert.FromBase64String(input)
-            decrypted = Encoding.UTF8.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
-            Return decrypted
+            Return Encoding.UTF8.GetString(AESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
 
         End Try
@@ -28,19 +26,17 @@ Public Class Main
     'Verschlüsselung------------------------------------------------------------------------------------------
     Function AES_Encrypt(ByVal input As String, ByVal pass As String) As String
         Dim AES As New RijndaelManaged
-        Dim Hash_AES As New MD5CryptoServiceProvider
-        Dim encrypted As String = ""
+        Dim Hash_MD5 As New MD5CryptoServiceProvider
         Try
-            Dim hash(31) As Byte
-            Dim temp As Byte() = Hash_AES.ComputeHash(Encoding.UTF8.GetBytes(pass))
-            Array.Copy(temp, 0, hash, 0, 16)
-            Array.Copy(temp, 0, hash, 15, 16)
-            AES.Key = hash
+            Dim key(31) As Byte
+            Dim hashBytes As Byte() = Hash_MD5.ComputeHash(Encoding.UTF8.GetBytes(pass))
+            Array.Copy(hashBytes, 0, key, 0, 16)
+            Array.Copy(hashBytes, 0, key, 15, 16)
+            AES.Key = key
             AES.Mode = CipherMode.ECB
-            Dim DESEncrypter As ICryptoTransform = AES.CreateEncryptor
+            Dim AESEncrypter As ICryptoTransform = AES.CreateEncryptor
             Dim Buffer As Byte() = Encoding.UTF8.GetBytes(input)
-            encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
-            Return encrypted
+            Return Convert.ToBase64String(AESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Catch ex As Exception
 
         End Try
