@@ -7,8 +7,8 @@ Public Class StartUpdateCheck
         Try
 
             Dim ProgrammVersion As String
-            Dim request As HttpWebRequest = DirectCast(WebRequest.Create("http://tortavo.com/Software/PasswordGenerator/Update.txt"), HttpWebRequest)
-            Dim httpResponse As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
+            Dim request As WebRequest = WebRequest.Create("http://tortavo.com/Software/PasswordGenerator/Update.txt")
+            Dim httpResponse As WebResponse = request.GetResponse()
 
             Dim reader As StreamReader = New StreamReader(httpResponse.GetResponseStream())
             Dim Line As String
