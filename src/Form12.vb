@@ -25,16 +25,14 @@ Public Class Form12
     End Function
 
     Function generateCode1()
-        Dim ZK As String
         Dim Zeichen As Integer
         Dim Z As Integer
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
 
-        ZK = Upper
         Zeichen = 1
 
-        erlaubte += ZK
+        erlaubte += Upper
         Z = Len(erlaubte)
         ' If the text is not a whole number, TryParse sets Zeichen to 0 and nothing is appended.
         Int32.TryParse(TextBox2.Text, Zeichen)
@@ -50,16 +48,14 @@ Public Class Form12
     End Function
 
     Function generateCode2()
-        Dim KK As String
         Dim Zeichen As Integer
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
         Dim K As Integer
 
-        KK = Lower
         Zeichen = 1
 
-        erlaubte += KK
+        erlaubte += Lower
         K = Len(erlaubte)
         Int32.TryParse(TextBox2.Text, Zeichen)
 
@@ -74,16 +70,14 @@ Public Class Form12
     End Function
 
     Function generateCode3()
-        Dim ZZ As String
         Dim Ziffern As Integer
         Dim Z As Integer
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
 
-        ZZ = Digits
         Ziffern = 1
 
-        erlaubte += ZZ
+        erlaubte += Digits
         Z = Len(erlaubte)
         Int32.TryParse(TextBox2.Text, Ziffern)
 
@@ -98,17 +92,15 @@ Public Class Form12
     End Function
 
     Function generateCode4()
-        Dim SZ As String
         Dim Zeichen As Integer
         Dim S As Integer
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
 
-        ' Len is 24 here; /, *, - and + appear twice and so come up twice as often.
-        SZ = Special
         Zeichen = 1
 
-        erlaubte += SZ
+        ' Len is 24 here; /, *, - and + appear twice and so come up twice as often.
+        erlaubte += Special
         S = Len(erlaubte)
         Int32.TryParse(TextBox2.Text, Zeichen)
 
