@@ -24,7 +24,7 @@ Public Class Form12
         Return CInt(value Mod CUInt(max)) + 1
     End Function
 
-    Function generateCode1()
+    Function generateUpper()
         Dim Zeichen As Integer
         Dim Z As Integer
         Dim Zufall As Integer = 0
@@ -47,7 +47,7 @@ Public Class Form12
         Return pw
     End Function
 
-    Function generateCode2()
+    Function generateLower()
         Dim Zeichen As Integer
         Dim Zufall As Integer = 0
         Dim erlaubte As String = ""
@@ -69,7 +69,7 @@ Public Class Form12
         Return pw
     End Function
 
-    Function generateCode3()
+    Function generateDigits()
         Dim Ziffern As Integer
         Dim Z As Integer
         Dim Zufall As Integer = 0
@@ -91,7 +91,7 @@ Public Class Form12
         Return pw
     End Function
 
-    Function generateCode4()
+    Function generateSpecial()
         Dim Zeichen As Integer
         Dim S As Integer
         Dim Zufall As Integer = 0
@@ -120,19 +120,19 @@ Public Class Form12
     ''' Each click appends one block of a single character class after the existing text.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        TextBox1.Text &= generateCode1()
+        TextBox1.Text &= generateUpper()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        TextBox1.Text &= generateCode2()
+        TextBox1.Text &= generateLower()
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        TextBox1.Text &= generateCode3()
+        TextBox1.Text &= generateDigits()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        TextBox1.Text &= generateCode4()
+        TextBox1.Text &= generateSpecial()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
