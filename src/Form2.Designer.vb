@@ -25,10 +25,10 @@ Partial Class Form2
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.NeuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SonstigesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MehrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearClipboardToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
@@ -90,15 +90,15 @@ Partial Class Form2
         resources.ApplyResources(Me.MenuStrip1, "MenuStrip1")
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.Control
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(30, 30)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripMenuItem, Me.SonstigesToolStripMenuItem, Me.InfoToolStripMenuItem, Me.ToolStripMenuItem1, Me.ClearClipboardToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.SonstigesToolStripMenuItem, Me.MehrToolStripMenuItem, Me.InfoToolStripMenuItem, Me.ClearClipboardToolStripMenuItem1})
         Me.MenuStrip1.Name = "MenuStrip1"
         '
-        'NeuToolStripMenuItem
+        'DateiToolStripMenuItem
         '
-        Me.NeuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseToolStripMenuItem1})
-        resources.ApplyResources(Me.NeuToolStripMenuItem, "NeuToolStripMenuItem")
-        Me.NeuToolStripMenuItem.ForeColor = System.Drawing.SystemColors.WindowFrame
-        Me.NeuToolStripMenuItem.Name = "NeuToolStripMenuItem"
+        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseToolStripMenuItem1})
+        resources.ApplyResources(Me.DateiToolStripMenuItem, "DateiToolStripMenuItem")
+        Me.DateiToolStripMenuItem.ForeColor = System.Drawing.SystemColors.WindowFrame
+        Me.DateiToolStripMenuItem.Name = "DateiToolStripMenuItem"
         '
         'SonstigesToolStripMenuItem
         '
@@ -107,19 +107,19 @@ Partial Class Form2
         Me.SonstigesToolStripMenuItem.ForeColor = System.Drawing.SystemColors.WindowFrame
         Me.SonstigesToolStripMenuItem.Name = "SonstigesToolStripMenuItem"
         '
+        'MehrToolStripMenuItem
+        '
+        Me.MehrToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TortavoMediaIncToolStripMenuItem, Me.MoreSoftwareToolStripMenuItem, Me.AppsToolStripMenuItem, Me.FontsToolStripMenuItem})
+        resources.ApplyResources(Me.MehrToolStripMenuItem, "MehrToolStripMenuItem")
+        Me.MehrToolStripMenuItem.ForeColor = System.Drawing.SystemColors.WindowFrame
+        Me.MehrToolStripMenuItem.Name = "MehrToolStripMenuItem"
+        '
         'InfoToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TortavoMediaIncToolStripMenuItem, Me.MoreSoftwareToolStripMenuItem, Me.AppsToolStripMenuItem, Me.FontsToolStripMenuItem})
+        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem1, Me.SpendenToolStripMenuItem, Me.EinführungToolStripMenuItem, Me.AufUpdatesPrüfenToolStripMenuItem})
         resources.ApplyResources(Me.InfoToolStripMenuItem, "InfoToolStripMenuItem")
         Me.InfoToolStripMenuItem.ForeColor = System.Drawing.SystemColors.WindowFrame
         Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        '
-        'ToolStripMenuItem1
-        '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem1, Me.SpendenToolStripMenuItem, Me.EinführungToolStripMenuItem, Me.AufUpdatesPrüfenToolStripMenuItem})
-        resources.ApplyResources(Me.ToolStripMenuItem1, "ToolStripMenuItem1")
-        Me.ToolStripMenuItem1.ForeColor = System.Drawing.SystemColors.WindowFrame
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         '
         'ClearClipboardToolStripMenuItem1
         '
@@ -491,8 +491,8 @@ Partial Class Form2
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents NeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MehrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TortavoMediaIncToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents CloseToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -503,7 +503,7 @@ Partial Class Form2
     Friend WithEvents SonstigesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents MeinePasswörterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FontsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -228,10 +228,10 @@ Public Class Form2
         If My.Settings.Sprache = "EN" Then
             Try
 
-                NeuToolStripMenuItem.Text = "File"
+                DateiToolStripMenuItem.Text = "File"
                 SonstigesToolStripMenuItem.Text = "Other"
-                InfoToolStripMenuItem.Text = "More"
-                ToolStripMenuItem1.Text = "Info"
+                MehrToolStripMenuItem.Text = "More"
+                InfoToolStripMenuItem.Text = "Info"
                 SpendenToolStripMenuItem.Text = "Donate"
                 ClearClipboardToolStripMenuItem1.Text = "Clear Clipboard"
 
@@ -252,16 +252,16 @@ Public Class Form2
 
 
     End Sub
-    Private Sub NeuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuToolStripMenuItem.Click
+    Private Sub DateiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateiToolStripMenuItem.Click
 
     End Sub
     Private Sub SonstigesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SonstigesToolStripMenuItem.Click
 
     End Sub
-    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+    Private Sub MehrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MehrToolStripMenuItem.Click
 
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
 
     End Sub
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
