@@ -64,10 +64,10 @@ Public Class Form13
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs)
         If NumericUpDown1.Text > 99 And My.Settings.Sprache = "DE" Then
-            MsgBox("Achtung! mehr als 99 Zeichen", 48)
+            MsgBox("Achtung! mehr als 99 Zeichen", MsgBoxStyle.Exclamation)
         End If
         If NumericUpDown1.Text > 99 And My.Settings.Sprache = "EN" Then
-            MsgBox("Attention! more than 99 symbols", 48)
+            MsgBox("Attention! more than 99 symbols", MsgBoxStyle.Exclamation)
         End If
     End Sub
 
